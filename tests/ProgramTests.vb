@@ -8,6 +8,8 @@ Public Class ProgramTests
 
     Private Shared ReadOnly Stubs As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "..", "stubs"))
 
+    Private Shared ReadOnly AppType As Type = GetType(WindowsApplication1.frmInstaller).Assembly.GetType("WindowsApplication1.My.MyApplication")
+
     Private program As Process
 
     ' A program left running would take the next test's clicks.
@@ -17,15 +19,26 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub StartShowsTheMainFormWithLogoAndTexts()
-        Dim appType As Type = GetType(WindowsApplication1.frmInstaller).Assembly.GetType("WindowsApplication1.My.MyApplication")
-        Dim app As Object = Activator.CreateInstance(appType, True)
-        appType.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
-        Using form As Form = CType(appType.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app), Form)
-        Assert.Equal("MelroTec International Software Installation Program", form.Text)
-        Assert.Equal(New Drawing.Size(464, 61), CType(form.Controls("PictureBox1"), PictureBox).Image.Size)
-        Assert.NotEmpty(form.Controls("lblProductDesc").Text)
-        Assert.NotEmpty(form.Controls("Notification").Text)
+        Dim app As Object = Activator.CreateInstance(AppType, True)
+        AppType.GetMethod("OnCreateMainForm", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(app, Nothing)
+        Using form As Form = CType(AppType.GetProperty("MainForm", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(app), Form)
+            Assert.Equal("MelroTec International Software Installation Program", form.Text)
+            Assert.Equal(New Drawing.Size(464, 61), CType(form.Controls("PictureBox1"), PictureBox).Image.Size)
+            Assert.NotEmpty(form.Controls("lblProductDesc").Text)
+            Assert.NotEmpty(form.Controls("Notification").Text)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowEndsTheProgram()
+        Dim app As ApplicationServices.WindowsFormsApplicationBase = CType(Activator.CreateInstance(AppType, True), ApplicationServices.WindowsFormsApplicationBase)
+        Dim shutDown As Boolean
+        AddHandler app.Shutdown, Sub() shutDown = True
+        Dim closeWindow As EventHandler = Sub() If Application.OpenForms.Count > 0 Then Application.OpenForms(0).Close()
+        AddHandler Application.Idle, closeWindow
+        Assert.True(Task.Run(Sub() app.Run(New String() {})).Wait(10000))
+        RemoveHandler Application.Idle, closeWindow
+        Assert.True(shutDown)
     End Sub
 
     <Fact>
