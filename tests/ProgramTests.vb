@@ -1,7 +1,3 @@
-Imports System.IO
-Imports System.Reflection
-Imports Xunit
-
 ' The jobs of shared/JOBS.md. All in one class, so that xunit runs them one at a time on the one display.
 Public Class ProgramTests
     Implements IDisposable
