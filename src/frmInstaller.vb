@@ -27,8 +27,8 @@ Public Class frmInstaller
     End Sub
 
     Private Sub btnInstallSoftware_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnInstallSoftware.Click
-        ' The relative path resolves against the current working directory, not necessarily the
-        ' executable's folder.
+        ' Setup\Setup.bat lies beside the program: start it from there, wherever the program was started from.
+        ChDir(Application.StartupPath)
         Shell("Setup\Setup.bat", AppWinStyle.MinimizedFocus)
     End Sub
 

@@ -38,10 +38,10 @@ Public Class ProgramTests
     End Sub
 
     <Fact>
-    Public Sub InstallSoftwareRunsTheSetupFromTheWorkingDirectory()
-        StartProgram(Stubs, Stubs & Path.PathSeparator & Environment.GetEnvironmentVariable("PATH"))
+    Public Sub InstallSoftwareRunsTheSetupBesideTheProgramFromAnotherFolder()
+        StartProgram(Path.GetTempPath(), Environment.GetEnvironmentVariable("PATH"))
         Click("Install Software")
-        Assert.Equal("Setup ran in " & Stubs, WaitForLine())
+        Assert.Equal("Setup ran in " & AppDomain.CurrentDomain.BaseDirectory.TrimEnd(Path.DirectorySeparatorChar), WaitForLine())
         Assert.False(program.HasExited)
     End Sub
 
