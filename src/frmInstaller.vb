@@ -14,7 +14,7 @@ Public Class frmInstaller
         End
     End Sub
 
-    Private Sub btnInstallDLL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVisitWebsite.Click
+    Private Sub btnVisitWebsite_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVisitWebsite.Click
         Dim web As String = "http://www.software-vendor.example"
         Try
             Process.Start(web)
