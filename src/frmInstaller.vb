@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Public Class frmInstaller
     Inherits System.Windows.Forms.Form
 
-    Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblWelcome.Click
+    Private Sub lblWelcome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblWelcome.Click
 
     End Sub
 
