@@ -25,7 +25,7 @@ Partial Class frmInstaller
         Me.btnInstallSoftware = New System.Windows.Forms.Button
         Me.lblClicktoInstall = New System.Windows.Forms.Label
         Me.btnVisitWebsite = New System.Windows.Forms.Button
-        Me.lbVisitWebsite = New System.Windows.Forms.Label
+        Me.lblVisitWebsite = New System.Windows.Forms.Label
         Me.btnExit = New System.Windows.Forms.Button
         Me.lblExit = New System.Windows.Forms.Label
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
@@ -84,14 +84,14 @@ Partial Class frmInstaller
         Me.btnVisitWebsite.Text = "Visit MelroTec' Website"
         Me.btnVisitWebsite.UseVisualStyleBackColor = True
         '
-        'lbVisitWebsite
+        'lblVisitWebsite
         '
-        Me.lbVisitWebsite.AutoSize = True
-        Me.lbVisitWebsite.Location = New System.Drawing.Point(206, 333)
-        Me.lbVisitWebsite.Name = "lbVisitWebsite"
-        Me.lbVisitWebsite.Size = New System.Drawing.Size(229, 13)
-        Me.lbVisitWebsite.TabIndex = 5
-        Me.lbVisitWebsite.Text = "Click this visit the MelroTec International website"
+        Me.lblVisitWebsite.AutoSize = True
+        Me.lblVisitWebsite.Location = New System.Drawing.Point(206, 333)
+        Me.lblVisitWebsite.Name = "lblVisitWebsite"
+        Me.lblVisitWebsite.Size = New System.Drawing.Size(229, 13)
+        Me.lblVisitWebsite.TabIndex = 5
+        Me.lblVisitWebsite.Text = "Click this visit the MelroTec International website"
         '
         'btnExit
         '
@@ -142,7 +142,7 @@ Partial Class frmInstaller
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.lblExit)
         Me.Controls.Add(Me.btnExit)
-        Me.Controls.Add(Me.lbVisitWebsite)
+        Me.Controls.Add(Me.lblVisitWebsite)
         Me.Controls.Add(Me.btnVisitWebsite)
         Me.Controls.Add(Me.lblClicktoInstall)
         Me.Controls.Add(Me.btnInstallSoftware)
@@ -160,7 +160,7 @@ Partial Class frmInstaller
     Friend WithEvents btnInstallSoftware As System.Windows.Forms.Button
     Friend WithEvents lblClicktoInstall As System.Windows.Forms.Label
     Friend WithEvents btnVisitWebsite As System.Windows.Forms.Button
-    Friend WithEvents lbVisitWebsite As System.Windows.Forms.Label
+    Friend WithEvents lblVisitWebsite As System.Windows.Forms.Label
     Friend WithEvents btnExit As System.Windows.Forms.Button
     Friend WithEvents lblExit As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
